@@ -1,0 +1,19 @@
+Partial Module Define
+
+    Public OperatePower As Byte     '操作权限
+    Public CloseForm As String
+    Public USB_Com As Boolean
+    Public YzCode As Byte
+    Public KeyName As String
+    Public ContorlType As UShort    '集控类型
+    Public ActionType() As String
+    ''' <summary>
+    ''' Backed by Byte; 总数 = 3 follows the three actions numbered 0 to 2.
+    ''' </summary>
+    Public Enum Action As Byte
+        报警停机 = 0
+        警告 = 1
+        指示 = 2
+        总数 = 3
+    End Enum
+End Module
