@@ -291,7 +291,7 @@ L0:
                         StartAddr_z = 0
                 End Select
             Else
-                ReDim Preserve InData(397)
+                ReDim Preserve InData(5 * EventCount - 1)
                 StartAddr_z = 0
             End If
             For i = 0 To DataLeng_z1 - 1 Step 2
@@ -820,7 +820,7 @@ erro:
             str = Trim(str)
             For config_i = 1 To Len(str)
                 Lang_str = Mid(str, config_i, 1)
-                If (Asc(Lang_str) >= 128) Or (Asc(Lang_str) < 0) Then
+                If (AscW(Lang_str) >= 128) Or (AscW(Lang_str) < 0) Then
                     chars_2 = InStr(StrWord, Lang_str, CompareMethod.Text)
                     If chars_2 = 0 Then
                         chars_2 = 32
@@ -910,7 +910,7 @@ erro:
         For config_i = 1 To Len(Name_Costom)
             Lang_str = Mid(Name_Costom, config_i, 1)
             If Lang_str = "" Then Continue For
-            If (Asc(Lang_str) < 0) Or (Asc(Lang_str) > 128) Then
+            If (AscW(Lang_str) < 0) Or (AscW(Lang_str) > 128) Then
                 If InStr(StrWord, Lang_str, CompareMethod.Text) = 0 Then
                     str_1 = str_1 & Lang_str
                 Else

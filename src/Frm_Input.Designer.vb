@@ -1,6 +1,22 @@
 Partial Class Frm_Input
 	Inherits System.Windows.Forms.Form
 #Region "Windows Form Designer generated code " 
+	<System.Diagnostics.DebuggerNonUserCode()> Public Sub New()
+		MyBase.New()
+		InitializeComponent()
+	End Sub
+	'Form 重写 Dispose，以清理组件列表。
+	<System.Diagnostics.DebuggerNonUserCode()> Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+		Try
+			If disposing AndAlso components IsNot Nothing Then
+				components.Dispose()
+			End If
+		Finally
+			MyBase.Dispose(disposing)
+		End Try
+	End Sub
+	'Windows 窗体设计器所必需的
+	Private components As System.ComponentModel.IContainer
 	<System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
 		Me.components = New System.ComponentModel.Container
 		Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Frm_Input))

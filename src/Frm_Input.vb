@@ -1,10 +1,12 @@
 Partial Friend Class Frm_Input
     Inherits System.Windows.Forms.Form
+    Dim Add_Start As Integer = 272 '定义数组的起始地址偏移272个
+    Dim selectindex(5) As Integer
 
     ''' <summary>
     ''' ReadWriteFlag 1 reloads the controls and 2 saves them. Other values do nothing.
     ''' </summary>
-    Private Sub Frm_Input_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Frm_Input_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.EnabledChanged
         If ReadWriteFlag = 1 Then
             Dim colComboBox() As ComboBox = New ComboBox() {ComboBox1, ComboBox6, ComboBox11, ComboBox16, ComboBox21, ComboBox26, ComboBox31, ComboBox36, ComboBox41, ComboBox46}
 
@@ -23,11 +25,11 @@ Partial Friend Class Frm_Input
         ReadWriteFlag = 0
     End Sub
 
-    Private Sub Frm_Input_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub Frm_Input_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         WriteValue()
     End Sub
 
-    Private Sub Frm_Input_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Frm_Input_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim jj As Integer = 0
 
         Dim colComboBox() As ComboBox = New ComboBox() {ComboBox1, ComboBox2, ComboBox3, ComboBox4, ComboBox5, ComboBox31, ComboBox32, ComboBox33, ComboBox34, ComboBox35, ComboBox6, _
