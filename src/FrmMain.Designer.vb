@@ -156,7 +156,7 @@ Partial Class FrmMain
         '
         Me.ToolStripTextBox4.Name = "ToolStripTextBox4"
         Me.ToolStripTextBox4.ReadOnly = True
-        Me.ToolStripTextBox4.Size = New System.Drawing.Size(160, 21)
+        Me.ToolStripTextBox4.Size = New System.Drawing.Size(200, 21)
         Me.ToolStripTextBox4.Visible = False
         '
         'ToolStripProgressBar1

@@ -36,7 +36,7 @@ Module USB_HID
     End Sub
 
     ''' <summary>
-    ''' Appends the Modbus CRC of frame(0 … count-1), low byte first, as Common.Calc_CRC computes it.
+    ''' Appends the Modbus CRC of the frame, low byte first, as Common.Calc_CRC computes it.
     ''' </summary>
     Private Sub AddCrc(ByVal frame As List(Of Byte))
         CRCH = 255
