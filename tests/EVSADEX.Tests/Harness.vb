@@ -7,6 +7,24 @@ Imports System.Threading
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
+''' All tests share the program's one state, so they form one collection; after the last one its
+''' windows are disposed on their thread, before the runner exits.
+''' </summary>
+<CollectionDefinition("Program")>
+Public Class ProgramCollection
+    Implements ICollectionFixture(Of ProgramCollection), IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        OnUi(Sub()
+                 For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                     f.Dispose()
+                 Next
+                 EVSADEX.My.MyProject.Forms.InPW.Dispose()
+             End Sub)
+    End Sub
+End Class
+
+''' <summary>
 ''' Runs every test on one thread, as the program runs on one: its forms and the My.Forms default
 ''' instances (FrmMain, InPW, Frm_Display_Event) live there. While a test pumps messages, a timer
 ''' answers the program's dialogs: it notes and closes each message box, and answers the password

@@ -2,6 +2,7 @@
 ''' One test a job, each through the program's own window, menus, pages and module cycle, against
 ''' the USB stand-in whose registers lie in module.txt.
 ''' </summary>
+<Collection("Program")>
 Public Class JobTests
 
     Private Shared ReadOnly Identity() As String = {"41=6160", "42=30"}

@@ -3,6 +3,7 @@ Imports System.IO
 ''' <summary>
 ''' The rules the jobs rest on, called directly with the module cycle stopped.
 ''' </summary>
+<Collection("Program")>
 Public Class RuleTests
 
     <Fact>
