@@ -6,7 +6,7 @@ Module ParaSet
 
     ''' <summary>
     ''' Indexes info_Text_C and info_Text_E. 输入显示内容 is 47, the index Frm_Input also reads
-    ''' directly; the entries between 14 and 47 are unused.
+    ''' directly; the entries from 15 to 46 are unused.
     ''' </summary>
     Public Enum info_Text
         停机报警 = 0

@@ -20,6 +20,22 @@ Public Class RuleTests
     End Sub
 
     <Fact>
+    Public Sub DisplayHelpers_SetTheirImages()
+        OnUi(Sub()
+                 Quiet()
+                 Dim box As New PictureBox
+                 Dim button As New Button
+                 DigitalDisplayN(box, 1, 0)
+                 Assert.NotNull(box.Image)
+                 box.Image = Nothing
+                 LedDisplayN_3c(box, 0, 0, 2)
+                 Assert.NotNull(box.Image)
+                 LedDisplayN_Green_L(button, 1, 0)
+                 Assert.NotNull(button.BackgroundImage)
+             End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Names_KeepTheFontsCharactersAndDropOthers()
         OnUi(Sub()
                  Quiet()
