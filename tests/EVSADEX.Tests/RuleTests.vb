@@ -217,7 +217,7 @@ Public Class RuleTests
                  Dim page As Frm_Engine_Speed = CType(Main.fr, Frm_Engine_Speed)
                  Assert.Equal("阈值", page.MyControl1.CName)
                  page.GroupBox9.Text = ""
-                 changeLanguage("zh-CN", page)
+                 changeLanguage("zh-CN", Main)
                  Assert.Equal("超速停机", page.GroupBox9.Text)
              End Sub)
     End Sub
