@@ -173,7 +173,7 @@ L0:
             ElseIf FunNum = 6 Then
                 ByteNum = 8
                 DataLeng_z1 = ByteNum - 6
-                val_num = 3
+                val_num = 4
             End If
         ElseIf FunNum = &HC Then
             DataLeng_z1 = ByteNum - 4
@@ -216,7 +216,7 @@ L0:
         ' If no reply length is known (a function other than 3, 5 or 6 and no ByteNum given), the
         ' frame is only sent and False is returned without waiting.
         If ByteNum = 0 Then
-            Return CMD
+            GoTo erro
         Else
             ReDim Data_s(ByteNum - 1)
         End If
@@ -910,7 +910,7 @@ erro:
         For config_i = 1 To Len(Name_Costom)
             Lang_str = Mid(Name_Costom, config_i, 1)
             If Lang_str = "" Then Continue For
-            If (AscW(Lang_str) < 0) Or (AscW(Lang_str) > 128) Then
+            If (AscW(Lang_str) < 0) Or (AscW(Lang_str) >= 128) Then
                 If InStr(StrWord, Lang_str, CompareMethod.Text) = 0 Then
                     str_1 = str_1 & Lang_str
                 Else

@@ -238,8 +238,7 @@ Partial Friend Class Frm_Input
                     Next 'Thing
 
                 Case 21, 29, 41, 49 '无单位标志 'INPUT _Frm_Col CH1-10单位显示标志位 保护阈值 保护模式判断
-                    For jj = 0 To 7 '输出方式配置  '十个显示方式
-                        ' Only the first eight trackbars are read in these modes.
+                    For jj = 0 To 9 '输出方式配置  '十个显示方式
                         colTrackBar(jj).Value = IndataConfig(Add_Start + 5 * jj + 4)
 
                     Next 'Thing

@@ -1007,8 +1007,8 @@ Module Initial_Value
             Next
 
             stri = 608
-            GetName(stri + 20) = "RPU560 Input 1 Settings"
-            GetName(stri + 21) = "RPU560 Input 1 valid type"
+            GetName(stri + 20) = "RPU560 Output 1 Settings"
+            GetName(stri + 21) = "RPU560 Output 1 valid type"
 
             GetName(stri + 22) = "Flywheel Teeth"
             GetName(stri + 23) = "Engine Rated Speed(r/min)"
@@ -1639,8 +1639,8 @@ Module Initial_Value
                 Set_Str_Name(844, "Input 6", 0)
                 Set_Str_Name(964, "Remote Start Input", 0)
                 Set_Str_Name(974, "Stop Input", 0)
-                Set_Str_Name(984, "Fuel Leakage Input", 0)
-                Set_Str_Name(994, "Over Ride Mode", 0)
+                Set_Str_Name(984, "Over Ride Mode", 0)
+                Set_Str_Name(994, "Fuel Leakage Input", 0)
                 Set_Str_Name(854, "Water Temperature", 0)
                 Set_Str_Name(864, "Oil Temperature", 0)
                 Set_Str_Name(874, "Oil Pressure", 0)

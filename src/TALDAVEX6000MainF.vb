@@ -501,7 +501,7 @@ Module TALDAVEX6000MainF
                             WorkNum = 0
                         Else
                             For j = 0 To 82
-                                RealTimeData(80 + j) = InData(j + 9) '读取实时状态寄存器
+                                RealTimeData(80 + j) = InData(j) '读取实时状态寄存器
                             Next
                         End If
                     Case 1183744 '读取实时数据查询
@@ -781,19 +781,21 @@ Module TALDAVEX6000MainF
                             If ReadWriteData(0, 6, CType((ComCmd.WriteJZData And &HFFFF&) + j, UInt16), JZDataBuf(j), 0) = False Then '写操作
                                 WorkNum = 0
                                 ComCmd.WriteJZData = 0
+                                ReDim JZAddrBuf(0)
                                 Exit Sub
                             End If
                         Else
                             If ReadWriteData(0, 6, JZAddrBuf(j), JZDataBuf(j), 0) = False Then '写操作
                                 WorkNum = 0
                                 ComCmd.WriteJZData = 0
+                                ReDim JZAddrBuf(0)
                                 Exit Sub
                             End If
                         End If
                     Next
-                    ' Back to one entry, so the next request defaults to consecutive addresses.
-                    ReDim JZAddrBuf(0)
                 End If
+                ' Back to one entry, so the next request defaults to consecutive addresses.
+                ReDim JZAddrBuf(0)
                 ComCmd.WriteJZData = 0
 
                 If WorkNum = 9 Then

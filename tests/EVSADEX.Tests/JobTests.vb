@@ -52,6 +52,10 @@ Public Class JobTests
                  Assert.True(Pump(Function() ContorlTypeStr = "EVSADEX-old"))
                  Assert.Equal(4660, BitData(0))
                  Assert.Equal(6100, RealTimeData(25))
+                 SetModule("30720=5", "30802=7", "41=6100", "42=30")
+                 Tag_treeview = 1134592
+                 Assert.True(Pump(Function() RealTimeData(80) = 5))
+                 Assert.Equal(7, RealTimeData(162))
              End Sub)
     End Sub
 
@@ -138,9 +142,13 @@ Public Class JobTests
                  SetModule(Identity)
                  Identified()
                  OperatePower = 0
+                 JZDataBuf = New UShort() {33, 44}
+                 JZAddrBuf = New UShort() {6500, 6501}
+                 ComCmd.WriteJZData = 6400
+                 WorkNum = 8
+                 Assert.True(Pump(Function() ComCmd.WriteJZData = 0))
                  Password = "2222"
                  JZDataBuf = New UShort() {11, 22}
-                 ReDim JZAddrBuf(0)
                  ComCmd.WriteJZData = 6400
                  WorkNum = 8
                  Assert.True(Pump(Function() ComCmd.WriteJZData = 0))
@@ -184,6 +192,19 @@ Public Class JobTests
                  Assert.Equal("水温", CType(Main.fr, Frm_Input).ComboBox1.Text)
                  String_To_IndataConfig()
                  Assert.Equal("水温", Get_Str_Name(794, 2))
+                 Dim kept() As UShort = CType(IndataConfig.Clone(), UShort())
+                 Array.Clear(IndataConfig, 272, 50)
+                 IndataConfig(272 + 5 * 9 + 4) = 400
+                 Input_Frm_Num = 21
+                 Try
+                     Dim fiveWords As New Frm_Input
+                     fiveWords.Show()
+                     fiveWords.Close()
+                     Assert.Equal(400, IndataConfig(272 + 5 * 9 + 4))
+                 Finally
+                     Input_Frm_Num = 1
+                     IndataConfig = kept
+                 End Try
              End Sub)
     End Sub
 End Class

@@ -206,8 +206,13 @@ Public Class RuleTests
                      Assert.Equal("Set Value", CType(Main.fr, Frm_Engine_Speed).MyControl1.CName)
                      Main.TreeView1.SelectedNode = Main.TreeView1.Nodes(1).Nodes(1)
                      Assert.Equal("18 High Speed Oil Pump", CType(Main.fr, Frm_Input).ComboBox2.Items(18))
+                     ContorlSoftVer = 0
+                     InitConfig_Init()
+                     Assert.Equal({"Over Ride Mode", "Fuel Leakage Input"}, {Get_Str_Name(984), Get_Str_Name(994)})
                  Finally
                      InitValue(1) = "0"
+                     ContorlSoftVer = 1
+                     InitConfig_Init()
                      AlarmName()
                  End Try
                  Assert.Equal("提示", Info(ParaSet.info_Text.提示))
