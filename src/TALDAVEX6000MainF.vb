@@ -781,15 +781,13 @@ Module TALDAVEX6000MainF
                             If ReadWriteData(0, 6, CType((ComCmd.WriteJZData And &HFFFF&) + j, UInt16), JZDataBuf(j), 0) = False Then '写操作
                                 WorkNum = 0
                                 ComCmd.WriteJZData = 0
-                                ReDim JZAddrBuf(0)
-                                Exit Sub
+                                Exit For
                             End If
                         Else
                             If ReadWriteData(0, 6, JZAddrBuf(j), JZDataBuf(j), 0) = False Then '写操作
                                 WorkNum = 0
                                 ComCmd.WriteJZData = 0
-                                ReDim JZAddrBuf(0)
-                                Exit Sub
+                                Exit For
                             End If
                         End If
                     Next
