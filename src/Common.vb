@@ -256,7 +256,7 @@ L0:
             ' Block offsets apply only while ComCmd.RConfig or RModeConfig is set. Otherwise every
             ' reply is stored from InData(0), whatever its start address.
             If ComCmd.RConfig Or ComCmd.RModeConfig Then
-                ReDim Preserve InData(1213)
+                ReDim Preserve InData(TALDAVEX6000_PYMAX - 1)
                 ' The offsets are running sums of each block's longest read, so the blocks pack
                 ' back to back in InData. &H1100 starts at 14, after the 14 registers of &H1000.
                 ' &H1300 starts at 14+48=62 (&H3E). &H9000 starts at 1004, and its 210 registers
@@ -266,27 +266,27 @@ L0:
                     Case &H1000
                         StartAddr_z = 0
                     Case &H1100
-                        StartAddr_z = &HE
+                        StartAddr_z = TALDAVEX6000_PY1
                     Case &H1300
-                        StartAddr_z = &H3E
+                        StartAddr_z = TALDAVEX6000_PY2
                     Case &H1700
-                        StartAddr_z = &H110
+                        StartAddr_z = TALDAVEX6000_PY3
                     Case &H1800
-                        StartAddr_z = &H14C
+                        StartAddr_z = TALDAVEX6000_PY4
                     Case &H1200
-                        StartAddr_z = &H194
+                        StartAddr_z = TALDAVEX6000_PY5
                     Case &H3000
-                        StartAddr_z = &H1A0
+                        StartAddr_z = TALDAVEX6000_PY6
                     Case &H2000
-                        StartAddr_z = &H200
+                        StartAddr_z = TALDAVEX6000_PY7
                     Case &H3500
-                        StartAddr_z = &H260
+                        StartAddr_z = TALDAVEX6000_PY8
                     Case &H2500
-                        StartAddr_z = &H28E
+                        StartAddr_z = TALDAVEX6000_PY9
                     Case &H8000
-                        StartAddr_z = &H31A
+                        StartAddr_z = TALDAVEX6000_PYStrStart
                     Case &H9000
-                        StartAddr_z = &H3EC
+                        StartAddr_z = TALDAVEX6000_PYStrStart_US
                     Case Else
                         StartAddr_z = 0
                 End Select

@@ -1,6 +1,6 @@
 Partial Friend Class Frm_Input
     Inherits System.Windows.Forms.Form
-    Dim Add_Start As Integer = 272 '定义数组的起始地址偏移272个
+    Dim Add_Start As Integer = TALDAVEX6000_PY3 '定义数组的起始地址偏移272个
     Dim selectindex(5) As Integer
 
     ''' <summary>
@@ -109,7 +109,7 @@ Partial Friend Class Frm_Input
 
         For kk = 0 To 5
             ' Reads word 0 of the first six six-word records starting at 272.
-            selectindex(kk) = IndataConfig(272 + 6 * kk + 0)
+            selectindex(kk) = IndataConfig(Add_Start + 6 * kk)
 
         Next
 

@@ -792,7 +792,7 @@ Module Initial_Value
             ' Each string label takes one entry here. Offsets 0 to 5 are inputs 1 to 6, 6 to 11
             ' are sensors 1 to 6, 12 to 16 are RPU560 inputs 1 to 5, and 17 to 20 are inputs 7 to
             ' 10.
-            stri = 794
+            stri = TALDAVEX6000_PYStrStart
             For i = 0 To 5
                 GetName(stri + 0 + i) = "TALDAVEX6000输入口" & CStr(i + 1) & "字符串CN"
             Next
@@ -1084,7 +1084,7 @@ Module Initial_Value
                 stri = stri + 35
             Next
 
-            stri = 794
+            stri = TALDAVEX6000_PYStrStart
             For i = 0 To 5
                 GetName(stri + 0 + i) = "TALDAVEX4100 Input " & CStr(i + 1) & " Label CN"
             Next
@@ -1126,7 +1126,7 @@ Module Initial_Value
         Dim i2 As Integer = 0
         ' InitConfig has 1214 entries, 0 to 1213. ReDim clears earlier values, so any slot not
         ' written below, such as the RPU560 block 608 to 653, holds the element type's default.
-        ReDim InitConfig(1213)
+        ReDim InitConfig(TALDAVEX6000_PYMAX - 1)
 
         i2 = 0
         InitConfig(i2 + 0) = 1  '0开机延时(s)
@@ -1597,7 +1597,7 @@ Module Initial_Value
         InitConfig(727) = 3
         InitConfig(762) = 0
 
-        i2 = 794
+        i2 = TALDAVEX6000_PYStrStart
         ' The string area starts at 794 and gives each label ten slots, so GetName entry 794 + k
         ' maps to InitConfig 794 + 10 × k. For example, GetName(800), sensor 1 CN, maps to
         ' InitConfig 854 to 863. Labels 0 to 20 form the CN set (794 to 1003) and labels 21 to 41

@@ -8,13 +8,13 @@ Module TALDAVEX6000MainF
 
         ' RealTimeData keeps 69 registers at 0-68, 11 at 69-79 and 83 at 80-162, matching the
         ' copies in TALDAVEX6000_Main.
-        ReDim IndataConfig(1213)
-        ReDim ModConfig(1213)
+        ReDim IndataConfig(TALDAVEX6000_PYMAX - 1)
+        ReDim ModConfig(TALDAVEX6000_PYMAX - 1)
         ReDim BitData(20)
         ReDim RealTimeData(162)
         ReDim JZSJData(35)
-        ReDim GetName(1213)
-        ReDim InitConfig(1213)
+        ReDim GetName(TALDAVEX6000_PYMAX - 1)
+        ReDim InitConfig(TALDAVEX6000_PYMAX - 1)
         ReDim JZAddrBuf(0)
         Call ReadInitValue() '读取配置文件
         Call ReadWords()
@@ -69,7 +69,7 @@ Module TALDAVEX6000MainF
             '故障设置字符
             For i = 0 To 11
                 Config_string_define(i) = Str_sd(Config_string_define(i), False)
-                Set_Str_Name(794 + 10 * i, Config_string_define(i), 2)
+                Set_Str_Name(TALDAVEX6000_PYStrStart + 10 * i, Config_string_define(i), 2)
             Next
         Else
             '故障设置字符
@@ -80,8 +80,8 @@ Module TALDAVEX6000MainF
                 Else
                     Config_string_define_US(i) = Config_string_define(i)
                 End If
-                Set_Str_Name(794 + 10 * i, Config_string_define_CN(i), 2)
-                Set_Str_Name(1004 + 10 * i, Config_string_define_US(i), 2)
+                Set_Str_Name(TALDAVEX6000_PYStrStart + 10 * i, Config_string_define_CN(i), 2)
+                Set_Str_Name(TALDAVEX6000_PYStrStart_US + 10 * i, Config_string_define_US(i), 2)
             Next
 
             '故障设置字符
@@ -92,8 +92,8 @@ Module TALDAVEX6000MainF
                 Else
                     Config_string_define_US(i) = Config_string_define(i)
                 End If
-                Set_Str_Name(794 + 10 * i, Config_string_define_CN(i), 2)
-                Set_Str_Name(1004 + 10 * i, Config_string_define_US(i), 2)
+                Set_Str_Name(TALDAVEX6000_PYStrStart + 10 * i, Config_string_define_CN(i), 2)
+                Set_Str_Name(TALDAVEX6000_PYStrStart_US + 10 * i, Config_string_define_US(i), 2)
             Next
         End If
     End Sub
@@ -113,15 +113,15 @@ Module TALDAVEX6000MainF
             '故障设置字符
             If Config_flag = 1 Then '用作配置显示
                 For i = 0 To 16
-                    Config_string_define_dis(i) = Get_Str_Name(794 + 10 * i, Config_flag, True)
+                    Config_string_define_dis(i) = Get_Str_Name(TALDAVEX6000_PYStrStart + 10 * i, Config_flag, True)
                 Next
             ElseIf Config_flag = 2 Then '用作配置写入
                 For i = 0 To 16
-                    Config_string_define(i) = Get_Str_Name(794 + 10 * i, Config_flag, True)
+                    Config_string_define(i) = Get_Str_Name(TALDAVEX6000_PYStrStart + 10 * i, Config_flag, True)
                     If InitValue(1) = 0 Then
-                        Config_string_define_CN(i) = Get_Str_Name(794 + 10 * i, Config_flag, True)
+                        Config_string_define_CN(i) = Get_Str_Name(TALDAVEX6000_PYStrStart + 10 * i, Config_flag, True)
                     Else
-                        Config_string_define_US(i) = Get_Str_Name(794 + 10 * i, Config_flag, True)
+                        Config_string_define_US(i) = Get_Str_Name(TALDAVEX6000_PYStrStart + 10 * i, Config_flag, True)
                     End If
 
                 Next
@@ -129,7 +129,7 @@ Module TALDAVEX6000MainF
                 '用作初始化
 
                 For i = 0 To 16
-                    Config_string_define(i) = Get_Str_Name(794 + 10 * i, Config_flag, True)
+                    Config_string_define(i) = Get_Str_Name(TALDAVEX6000_PYStrStart + 10 * i, Config_flag, True)
                     Config_string_define_dis(i) = Config_string_define(i)
                 Next
             End If
@@ -138,8 +138,8 @@ Module TALDAVEX6000MainF
             '故障设置字符
             If Config_flag = 1 Then '用作配置显示
                 For i = 0 To 20
-                    Config_string_define_CN_dis(i) = Get_Str_Name(794 + 10 * i, Config_flag, True)
-                    Config_string_define_US_dis(i) = Get_Str_Name(1004 + 10 * i, Config_flag, True)
+                    Config_string_define_CN_dis(i) = Get_Str_Name(TALDAVEX6000_PYStrStart + 10 * i, Config_flag, True)
+                    Config_string_define_US_dis(i) = Get_Str_Name(TALDAVEX6000_PYStrStart_US + 10 * i, Config_flag, True)
                     If InitValue(1) = 0 Then
                         Config_string_define_dis(i) = Config_string_define_CN_dis(i)
                     Else
@@ -149,8 +149,8 @@ Module TALDAVEX6000MainF
 
             ElseIf Config_flag = 2 Then '用作配置写入
                 For i = 0 To 20
-                    Config_string_define_CN(i) = Get_Str_Name(794 + 10 * i, Config_flag, True)
-                    Config_string_define_US(i) = Get_Str_Name(1004 + 10 * i, Config_flag, True)
+                    Config_string_define_CN(i) = Get_Str_Name(TALDAVEX6000_PYStrStart + 10 * i, Config_flag, True)
+                    Config_string_define_US(i) = Get_Str_Name(TALDAVEX6000_PYStrStart_US + 10 * i, Config_flag, True)
                     If InitValue(1) = 0 Then
                         Config_string_define(i) = Config_string_define_CN(i)
                     Else
@@ -161,8 +161,8 @@ Module TALDAVEX6000MainF
                 '用作初始化
 
                 For i = 0 To 20
-                    Config_string_define_CN(i) = Get_Str_Name(794 + 10 * i, Config_flag, True)
-                    Config_string_define_US(i) = Get_Str_Name(1004 + 10 * i, Config_flag, True)
+                    Config_string_define_CN(i) = Get_Str_Name(TALDAVEX6000_PYStrStart + 10 * i, Config_flag, True)
+                    Config_string_define_US(i) = Get_Str_Name(TALDAVEX6000_PYStrStart_US + 10 * i, Config_flag, True)
                     If InitValue(1) = 0 Then
                         Config_string_define_dis(i) = Config_string_define_CN(i)
                         Config_string_define(i) = Config_string_define_CN(i)
@@ -224,7 +224,7 @@ Module TALDAVEX6000MainF
         ' Walks all 1214 config slots, matching the 1213 upper bound of the arrays sized in Works.
         ' Only slots where IndataConfig (values to send) differs from ModConfig (values last read)
         ' are written, so unchanged slots cost no serial traffic.
-        While i < 1214
+        While i < TALDAVEX6000_PYMAX
             If ModConfig(i) <> IndataConfig(i) And CancelFlag <> 0 Then 'Gotsomething
 
                 ' Slot-to-register map: 0-13 → 4096+i, 14-61 → 4352+(i-14), 62-271 → 4864+(i-62),
@@ -232,79 +232,79 @@ Module TALDAVEX6000MainF
                 ' → 12288+(i-416), 512-607 → 8192+(i-512), 654-793 → 9472+(i-654), 794-1003 →
                 ' 32768+(i-794), 1004-1213 → 36864+(i-1004). For example, slot 100 goes to 4864+38
                 ' = 4902.
-                If i < 14 Then
+                If i < TALDAVEX6000_PY1 Then
                     add = 4096 + i
-                ElseIf i < 62 Then '测控参数改变，长度
+                ElseIf i < TALDAVEX6000_PY2 Then '测控参数改变，长度
                     ' Setting i to the last slot of a range together with ErrFlag skips the rest
                     ' of it, because the i + 1 at the loop end lands on the next range's first
                     ' slot. Here slots 57-61 are skipped when RealTimeData(26) is below 25 or the
                     ' model is EVSADEX-old.
                     If (RealTimeData(26) < 25 Or InitValue(0) = "EVSADEX-old") AndAlso i >= 57 Then
                         ErrFlag = True 'Err
-                        i = 61
+                        i = TALDAVEX6000_PY2 - 1
                     End If
-                    add = 4352 + i - 14
-                ElseIf i < 272 Then '测控参数改变，非长度
-                    add = 4864 + i - 62
-                ElseIf i < 332 Then
+                    add = 4352 + i - TALDAVEX6000_PY1
+                ElseIf i < TALDAVEX6000_PY3 Then '测控参数改变，非长度
+                    add = 4864 + i - TALDAVEX6000_PY2
+                ElseIf i < TALDAVEX6000_PY4 Then
                     ' With ContorlSoftVer 0 only slots 272-307 of this range are sent.
                     If ContorlSoftVer = 0 Then
                         If i < 308 Then
-                            add = 5888 + i - 272
+                            add = 5888 + i - TALDAVEX6000_PY3
                         Else
                             ErrFlag = True 'Err
-                            i = 331
+                            i = TALDAVEX6000_PY4 - 1
                         End If
                     Else
-                        add = 5888 + i - 272
+                        add = 5888 + i - TALDAVEX6000_PY3
                     End If
 
-                ElseIf i < 404 Then
-                    add = 6144 + i - 332
-                ElseIf i < 416 Then
-                    add = 4608 + i - 404
-                ElseIf i < 512 Then
-                    add = 12288 + i - 416
-                ElseIf i < 608 Then
-                    add = 8192 + i - 512
-                ElseIf i < 654 Then
+                ElseIf i < TALDAVEX6000_PY5 Then
+                    add = 6144 + i - TALDAVEX6000_PY4
+                ElseIf i < TALDAVEX6000_PY6 Then
+                    add = 4608 + i - TALDAVEX6000_PY5
+                ElseIf i < TALDAVEX6000_PY7 Then
+                    add = 12288 + i - TALDAVEX6000_PY6
+                ElseIf i < TALDAVEX6000_PY8 Then
+                    add = 8192 + i - TALDAVEX6000_PY7
+                ElseIf i < TALDAVEX6000_PY9 Then
                     ' Slots 608-653 are never written. The address computed here goes unused
                     ' because ErrFlag is set.
-                    i = 653
+                    i = TALDAVEX6000_PY9 - 1
                     ErrFlag = True 'Err
-                    add = 13568 + i - 608
-                ElseIf i < 794 Then
+                    add = 13568 + i - TALDAVEX6000_PY8
+                ElseIf i < TALDAVEX6000_PYStrStart Then
                     If RealTimeData(26) < 25 Or InitValue(0) = "EVSADEX-old" Then
                         ErrFlag = True 'Err
-                        i = 793
+                        i = TALDAVEX6000_PYStrStart - 1
                     End If
-                    add = 9472 + i - 654
+                    add = 9472 + i - TALDAVEX6000_PY9
 
-                ElseIf i < 1004 Then
+                ElseIf i < TALDAVEX6000_PYStrStart_US Then
 
                     ' Each text block spans 10 slots, and No_2bit is its block number 0-20. For
                     ' example, slot 857 → 63 \ 10 = 6. A block whose Config_string_addr entry is
                     ' not 1 (blocks 12-16) is skipped whole.
-                    No_2bit = CType((i - 794) \ 10, UInt16)
+                    No_2bit = (i - TALDAVEX6000_PYStrStart) \ 10
                     If Config_string_addr(No_2bit) <> 1 Then
                         ErrFlag = True 'Err
-                        i = 794 + (No_2bit + 1) * 10 - 1
+                        i = TALDAVEX6000_PYStrStart + (No_2bit + 1) * 10 - 1
                     End If
 
-                    add = 32768 + i - 794
-                ElseIf i < 1214 Then
+                    add = 32768 + i - TALDAVEX6000_PYStrStart
+                ElseIf i < TALDAVEX6000_PYMAX Then
                     ' The second text area is written only when ContorlSoftVer is not 0.
                     If ContorlSoftVer = 0 Then
                         ErrFlag = True 'Err
-                        i = 1213
+                        i = TALDAVEX6000_PYMAX - 1
                     Else
-                        No_2bit = CType((i - 1004) \ 10, UInt16)
+                        No_2bit = (i - TALDAVEX6000_PYStrStart_US) \ 10
                         If Config_string_addr(No_2bit) <> 1 Then
                             ErrFlag = True 'Err
-                            i = 1004 + (No_2bit + 1) * 10 - 1
+                            i = TALDAVEX6000_PYStrStart_US + (No_2bit + 1) * 10 - 1
                         End If
 
-                        add = 36864 + i - 1004
+                        add = 36864 + i - TALDAVEX6000_PYStrStart_US
                     End If
                 Else
                     ErrFlag = True 'Err
@@ -352,7 +352,7 @@ Module TALDAVEX6000MainF
                 .Button1.Visible = True
                 ' Progress runs from 30 to 100 as 30 + i*70\1213. For example, i 606 → 64 and i
                 ' 1213 → 100.
-                .ToolStripProgressBar1.Value = CInt(30 + (i * 70 \ 1213))
+                .ToolStripProgressBar1.Value = 30 + (i * 70 \ (TALDAVEX6000_PYMAX - 1))
             End With
             i = i + 1
         End While
@@ -586,7 +586,7 @@ Module TALDAVEX6000MainF
                         IndataConfig(58) = 30
                         IndataConfig(59) = 10
 
-                        For j = 654 To 793
+                        For j = TALDAVEX6000_PY9 To TALDAVEX6000_PYStrStart - 1
                             IndataConfig(j) = InitConfig(j)
                         Next
 
