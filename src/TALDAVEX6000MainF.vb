@@ -11,8 +11,8 @@ Module TALDAVEX6000MainF
         ReDim IndataConfig(TALDAVEX6000_PYMAX - 1)
         ReDim ModConfig(TALDAVEX6000_PYMAX - 1)
         ReDim BitData(20)
-        ReDim RealTimeData(162)
-        ReDim JZSJData(35)
+        ReDim RealTimeData(RealData_PY3 - 1)
+        ReDim JZSJData(JZ_PY1 - 1)
         ReDim GetName(TALDAVEX6000_PYMAX - 1)
         ReDim InitConfig(TALDAVEX6000_PYMAX - 1)
         ReDim JZAddrBuf(0)
@@ -416,7 +416,7 @@ Module TALDAVEX6000MainF
                         Exit Sub
                     End If
 
-                    ContorlType = 6000
+                    ContorlType = TALDAVEX6000TYPE
                     If ReadModConfig() = False Then
                         WorkNum = 0
                     Else
@@ -430,7 +430,7 @@ Module TALDAVEX6000MainF
                 End If
 
             Case 3
-                If ContorlType = 6000 Then
+                If ContorlType = TALDAVEX6000TYPE Then
                     If ReadWriteData(ModAddr, 3, 0, 21, 0) = False Then
                         WorkNum = 0
                         Exit Sub
@@ -442,15 +442,15 @@ Module TALDAVEX6000MainF
                     Next
                     ' RealTimeData(25) comes from register 41 (16+25) and keeps its old value, 0
                     ' at start, until a node reading that block is selected.
-                    If RealTimeData(25) = 6100 Then
+                    If RealTimeData(25) = TALDAVEX6000TYPEA Then
                         ContorlTypeStr = "EVSADEX-old"
-                    ElseIf RealTimeData(25) = 6020 Then
+                    ElseIf RealTimeData(25) = TALDAVEX6000EG Then
                         ContorlTypeStr = "TALDAVEX6000EG"
-                    ElseIf RealTimeData(25) = 6030 Then
+                    ElseIf RealTimeData(25) = TALDAVEX6000ED Then
                         ContorlTypeStr = "TALDAVEX6000ED"
-                    ElseIf RealTimeData(25) = 6000 Then
+                    ElseIf RealTimeData(25) = TALDAVEX6000E Then
                         ContorlTypeStr = "TALDAVEX6000E"
-                    ElseIf RealTimeData(25) = 6160 Then
+                    ElseIf RealTimeData(25) = TALDAVEX6000S Then
                         ContorlTypeStr = "EVSADEX"
 
                     Else
@@ -469,7 +469,7 @@ Module TALDAVEX6000MainF
 
                 Select Case Tag_treeview
                     Case 1114112, 1118208, 1122304
-                        If ContorlType = 6000 Then
+                        If ContorlType = TALDAVEX6000TYPE Then
                             If ReadWriteData(ModAddr, 3, 16, 69, 0) = False Then
                                 WorkNum = 0
                             Else
@@ -479,7 +479,7 @@ Module TALDAVEX6000MainF
                             End If
                         End If
                     Case 1126400
-                        If ContorlType = 6000 Then
+                        If ContorlType = TALDAVEX6000TYPE Then
                             If ReadWriteData(ModAddr, 3, 16, 69, 0) = False Then
                                 WorkNum = 0
                             Else
@@ -493,7 +493,7 @@ Module TALDAVEX6000MainF
                             WorkNum = 0
                         Else
                             For j = 0 To 10
-                                RealTimeData(69 + j) = InData(j) '读取实时状态寄存器
+                                RealTimeData(RealData_PY1 + j) = InData(j) '读取实时状态寄存器
                             Next
                         End If
                     Case 1134592
@@ -501,11 +501,11 @@ Module TALDAVEX6000MainF
                             WorkNum = 0
                         Else
                             For j = 0 To 82
-                                RealTimeData(80 + j) = InData(j) '读取实时状态寄存器
+                                RealTimeData(RealData_PY2 + j) = InData(j) '读取实时状态寄存器
                             Next
                         End If
                     Case 1183744 '读取实时数据查询
-                        If ContorlType = 6000 Then
+                        If ContorlType = TALDAVEX6000TYPE Then
                             If ReadWriteData(ModAddr, 3, 16, 69, 0) = False Then
                                 WorkNum = 0
                             Else
@@ -523,7 +523,7 @@ Module TALDAVEX6000MainF
                         End If
 
                     Case 1179648
-                        If ContorlType = 6000 Then
+                        If ContorlType = TALDAVEX6000TYPE Then
                             If ReadWriteData(ModAddr, 3, 16, 69, 0) = False Then
                                 WorkNum = 0
                             Else
@@ -569,7 +569,7 @@ Module TALDAVEX6000MainF
                     Exit Sub
                 End If
                 Display_Output_Costom = True
-                ContorlType = 6000
+                ContorlType = TALDAVEX6000TYPE
                 If ReadConfig() = True Then
 
                     With FrmMain
@@ -602,15 +602,15 @@ Module TALDAVEX6000MainF
                     FrmMain.ToolStripLabel4.Text = CStr(IIf(InitValue(1) = 1, "Current Module:", "当前模块："))
                     FrmMain.ToolStripLabel4.Visible = True
 
-                    If RealTimeData(25) = 6100 Then
+                    If RealTimeData(25) = TALDAVEX6000TYPEA Then
                         InitValue(0) = "EVSADEX-old"
-                    ElseIf RealTimeData(25) = 6020 Then
+                    ElseIf RealTimeData(25) = TALDAVEX6000EG Then
                         InitValue(0) = "TALDAVEX6000EG"
-                    ElseIf RealTimeData(25) = 6030 Then
+                    ElseIf RealTimeData(25) = TALDAVEX6000ED Then
                         InitValue(0) = "TALDAVEX6000ED"
-                    ElseIf RealTimeData(25) = 6000 Then
+                    ElseIf RealTimeData(25) = TALDAVEX6000E Then
                         InitValue(0) = "TALDAVEX6000E"
-                    ElseIf RealTimeData(25) = 6160 Then
+                    ElseIf RealTimeData(25) = TALDAVEX6000S Then
                         InitValue(0) = "EVSADEX"
                     ElseIf RealTimeData(25) = 0 Then '部分模块的型号寄存器存在问题。
                         InitValue(0) = "EVSADEX"
