@@ -1,5 +1,4 @@
 Imports System.Threading
-Imports System.Globalization
 Imports System.IO
 
 Module Common
@@ -83,9 +82,8 @@ L0:
     ''' clear.
     ''' </summary>
     Public Function ReadModConfig() As Boolean
-        Dim jg As Boolean = False
-        If Not OpenCom() Then Return jg
-        If Not ReadWriteData(ModAddr, 3, &H1000, 14) Then Return jg
+        If Not OpenCom() Then Return False
+        If Not ReadWriteData(ModAddr, 3, &H1000, 14) Then Return False
         If Not ComCmd.WConfig Then FrmMain.ToolStripProgressBar1.Value = 6
 
         If RealTimeData(26) >= 25 And InitValue(0) = "EVSADEX" Then
@@ -120,8 +118,7 @@ L0:
             If ReadWriteData(ModAddr, 3, &H8000, 210) AndAlso Not ComCmd.WConfig Then FrmMain.ToolStripProgressBar1.Value = 100
             If ReadWriteData(ModAddr, 3, &H9000, 210) AndAlso Not ComCmd.WConfig Then FrmMain.ToolStripProgressBar1.Value = 100
         End If
-        jg = True
-        Return jg
+        Return True
     End Function
     Public Function ReadWriteData(ByVal Addr As Byte, ByVal FunNum As Byte, ByVal StartAddr As UInt16, ByVal DataLeng As UInt16, Optional ByVal ByteNum As UInt16 = 0) As Boolean
         Dim Data_s() As Byte
@@ -468,7 +465,6 @@ erro:
     ''' sensor 2. Lower codes map to action Num1+16.
     ''' </summary>
     Public Function AlarmLogName(ByVal num As Byte, ByVal Num1 As Byte) As String
-        Dim Name As String = ""
         Dim cls As UInt16 = 0
         If num = 1 Then
             If Num1 >= 144 Then
@@ -755,7 +751,7 @@ erro:
     ''' </summary>
     Public Function Get_Str_Name(ByVal str_Num As Integer, Optional ByVal Config_flag As Byte = 0, Optional ByVal StrWord_flag As Boolean = True) As String
         Dim config_i As Byte = 0
-        Dim cls_1, cls_2 As UInt16
+        Dim cls_1 As UInt16
         Dim ln As UInt16 = 0
         Dim chars As UInt16 = 0
         Dim str_space As String = ""
@@ -769,12 +765,12 @@ erro:
                 Case Else
                     chars = IndataConfig(str_Num + config_i)
             End Select
-            cls_1 = CUShort(chars And 255) * 256 + (chars >> 8)
+            cls_1 = (chars And 255) * 256 + (chars >> 8)
             If ln = 0 Then
                 ' 64000 is 250*256, so the first byte is a lead byte and both bytes form one
                 ' glyph. Register &H05FA gives index 5, the sixth character of StrWord.
                 If cls_1 >= 64000 Then
-                    chars = (CUShort((cls_1 >> 8)) - 250) * 256 + (cls_1 And 255)
+                    chars = ((cls_1 >> 8) - 250) * 256 + (cls_1 And 255)
                     str_space = str_space & Mid(IIf(StrWord_flag, StrWord, StrWord560), chars + 1, 1)
                 Else
                     str_space = str_space & Chr(cls_1 >> 8)
@@ -939,7 +935,7 @@ erro:
                 ElseIf Data_Num = &H7FFE Then
                     Return "####°C,####°F"
                 Else
-                    Return CInt(Cint16(Data_Num)) & "°C," & Format(32 + Cint16(Data_Num) * 1.8, "###") & "°F"
+                    Return Cint16(Data_Num) & "°C," & Format(32 + Cint16(Data_Num) * 1.8, "###") & "°F"
                 End If
             Case 1
                 If Data_Num = &H7FFF Then
@@ -947,7 +943,7 @@ erro:
                 ElseIf Data_Num = &H7FFE Then
                     Return "####kPa,####Bar,####Psi"
                 Else
-                    Return CUInt(Data_Num) & "kPa," & Format(Data_Num / 100, "0.00") & "Bar," & Format(Data_Num * 0.145, "0.00") & "Psi"
+                    Return Data_Num & "kPa," & Format(Data_Num / 100, "0.00") & "Bar," & Format(Data_Num * 0.145, "0.00") & "Psi"
                 End If
             Case 3
                 If Data_Num = &H7FFF Then
@@ -955,7 +951,7 @@ erro:
                 ElseIf Data_Num = &H7FFE Then
                     Return "####%"
                 Else
-                    Return CUInt(Data_Num) & "%"
+                    Return Data_Num & "%"
                 End If
             Case 5
                 If Data_Num = &H7FFF Then
@@ -963,7 +959,7 @@ erro:
                 ElseIf Data_Num = &HFFFF Then
                     Return "x x x"
                 Else
-                    Return CUInt(Data_Num)
+                    Return Data_Num
                 End If
             Case 6, 8
                 If Data_Num = &H7FFF Then
@@ -1071,16 +1067,16 @@ erro:
                 Return str
             Else
                 If InitValue(1) = 0 Then
-                    Return "传感器" & CUInt(Config_Sensor_Num)
+                    Return "传感器" & Config_Sensor_Num
                 Else
-                    Return "Sensor " & CUInt(Config_Sensor_Num)
+                    Return "Sensor " & Config_Sensor_Num
                 End If
             End If
         Catch ex As Exception
             If InitValue(1) = 0 Then
-                Return "传感器" & CUInt(Config_Sensor_Num)
+                Return "传感器" & Config_Sensor_Num
             Else
-                Return "Sensor " & CUInt(Config_Sensor_Num)
+                Return "Sensor " & Config_Sensor_Num
             End If
         End Try
     End Function

@@ -1,5 +1,3 @@
-Imports System.Drawing.Font
-Imports System.Runtime.InteropServices
 Partial Module Define
 
     ''' <summary>

@@ -1,6 +1,3 @@
-Imports System.Text.Encoding
-
-
 Partial Module Define
 
     ''' <summary>

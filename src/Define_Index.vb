@@ -1,4 +1,3 @@
-Imports System.Drawing.Font
 Partial Module Define
     ''' <summary>
     ''' As Byte, these start indices cannot exceed 255.

@@ -3,7 +3,7 @@ Public Class Frm_Engine_Speed
     ''' Every slot below is IndataConfig(Start_Add + n), so with 14 this page uses table indices
     ''' 20–35, 48–51 and 58–61 (for example, 14 + 47 = 61). Changing it moves every field at once.
     ''' </summary>
-    Dim Start_Add As Integer = 14 '定义数组的起始地址偏移14个
+    Dim Start_Add As Integer = TALDAVEX6000_PY1 '定义数组的起始地址偏移14个
 
     ''' <summary>
     ''' The shared ReadWriteFlag turns an Enabled toggle into a command: 1 reloads the controls from

@@ -226,10 +226,10 @@ Partial Friend Class Frm_Input
                 End Select
 
 
-                jj += CByte(1)
+                jj += 1
             Next 'Thing
 
-            jj = CByte(0)
+            jj = 0
             Select Case Input_Frm_Num
                 Case 1, 9 'INPUT _Frm_Col CH1-10单位显示标志位 保护阈值 保护模式判断
                     For jj = 0 To 9 '输出方式配置  '十个显示方式
@@ -249,14 +249,14 @@ Partial Friend Class Frm_Input
             If Input_Frm_Num = 1 Then
 
                 '保护模式判断
-                CheckBox3.Checked = CBool(IndataConfig(Add_Start + 3 * (1 + 1) * (1 + 1) + 5))
-                ' Offset 3 * 2 * 2 + 5 = 17 is word 5 of channel 2 (6 * 2 + 5). The next lines
+                CheckBox3.Checked = CBool(IndataConfig(Add_Start + 6 * 2 + 5))
+                ' Offset 6 * 2 + 5 = 17 is word 5 of channel 2. The next lines
                 ' give 23, 29 and 35, which are channels 3, 4 and 5.
-                CheckBox4.Checked = CBool(IndataConfig(Add_Start + 3 * (1 + 1) * (1 + 2) + 5))
+                CheckBox4.Checked = CBool(IndataConfig(Add_Start + 6 * 3 + 5))
 
                 'FM-407 Please add contorl state save
-                CheckBox5.Checked = CBool(IndataConfig(Add_Start + 3 * (1 + 1) * (1 + 3) + 5))
-                CheckBox6.Checked = CBool(IndataConfig(Add_Start + 3 * (1 + 1) * (1 + 4) + 5))
+                CheckBox5.Checked = CBool(IndataConfig(Add_Start + 6 * 4 + 5))
+                CheckBox6.Checked = CBool(IndataConfig(Add_Start + 6 * 5 + 5))
 
             End If
         Catch ex As Exception
@@ -358,12 +358,12 @@ Partial Friend Class Frm_Input
                         End If
                         jj += 1
 
-                        jj_temp = CByte(0)
+                        jj_temp = 0
                         For Each Thing1 As TrackBar In colTrackBar
                             ' Thresholds do not depend on Thing, so every pass writes the same
                             ' values.
                             IndataConfig(Add_Start + 6 * jj_temp + 4) = CUShort(Thing1.Value) '保护阈值
-                            jj_temp += CByte(1)
+                            jj_temp += 1
                         Next 'Thing
 
 
@@ -396,10 +396,10 @@ Partial Friend Class Frm_Input
                         End If
                         jj += 1
 
-                        jj_temp = CByte(0)
+                        jj_temp = 0
                         For Each Thing1 As TrackBar In colTrackBar
                             IndataConfig(Add_Start + 5 * jj_temp + 4) = CUShort(Thing1.Value) '保护阈值
-                            jj_temp += CByte(1)
+                            jj_temp += 1
                         Next 'Thing
 
                 End Select
@@ -409,11 +409,11 @@ Partial Friend Class Frm_Input
             If Input_Frm_Num = 1 Then
 
                 '保护模式判断
-                IndataConfig(Add_Start + 3 * (1 + 1) * (1 + 1) + 5) = CUShort(IIf(CheckBox3.Checked = True, 1, 0))
-                IndataConfig(Add_Start + 3 * (1 + 1) * (1 + 2) + 5) = CUShort(IIf(CheckBox4.Checked = True, 1, 0))
+                IndataConfig(Add_Start + 6 * 2 + 5) = CUShort(IIf(CheckBox3.Checked = True, 1, 0))
+                IndataConfig(Add_Start + 6 * 3 + 5) = CUShort(IIf(CheckBox4.Checked = True, 1, 0))
                 'FM-407 Please add contorl state save
-                IndataConfig(Add_Start + 3 * (1 + 1) * (1 + 3) + 5) = CUShort(IIf(CheckBox5.Checked = True, 1, 0))
-                IndataConfig(Add_Start + 3 * (1 + 1) * (1 + 4) + 5) = CUShort(IIf(CheckBox6.Checked = True, 1, 0))
+                IndataConfig(Add_Start + 6 * 4 + 5) = CUShort(IIf(CheckBox5.Checked = True, 1, 0))
+                IndataConfig(Add_Start + 6 * 5 + 5) = CUShort(IIf(CheckBox6.Checked = True, 1, 0))
 
             End If
 

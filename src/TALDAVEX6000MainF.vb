@@ -1,5 +1,3 @@
-Imports System.Windows.Forms
-Imports System.Object
 Imports System.IO.Ports
 Imports EVSADEX.ParaSet
 Module TALDAVEX6000MainF
@@ -615,7 +613,7 @@ Module TALDAVEX6000MainF
                     ElseIf RealTimeData(25) = 0 Then '部分模块的型号寄存器存在问题。
                         InitValue(0) = "EVSADEX"
                     End If
-                    FrmMain.ToolStripTextBox4.Text = CType(IIf(InitValue(1) = 1, CStr(InitValue(0) + "Module"), CStr(InitValue(0) + "模块")), String)
+                    FrmMain.ToolStripTextBox4.Text = CStr(IIf(InitValue(1) = 1, InitValue(0) + "Module", InitValue(0) + "模块"))
 
                     FrmMain.TALDAVEX6000MenuItem.Checked = True
                     FrmMain.RPU560MenuItem.Checked = False
@@ -778,7 +776,7 @@ Module TALDAVEX6000MainF
                         ' starting at the low 16 bits of WriteJZData. Otherwise JZAddrBuf(j) gives
                         ' each value's address and must be at least as long as JZDataBuf.
                         If JZAddrBuf.Length = 1 Then
-                            If ReadWriteData(0, 6, CType((ComCmd.WriteJZData And &HFFFF&) + j, UInt16), JZDataBuf(j), 0) = False Then '写操作
+                            If ReadWriteData(0, 6, (ComCmd.WriteJZData And &HFFFF&) + j, JZDataBuf(j), 0) = False Then '写操作
                                 WorkNum = 0
                                 ComCmd.WriteJZData = 0
                                 Exit For
@@ -902,17 +900,17 @@ Module TALDAVEX6000MainF
             Select Case Alarmnum
                 Case 1
                     EventRecord(i).EventType = Info(ParaSet.info_Text.停机报警)
-                    RecordTemp = AlarmLogName(Alarmnum, CType(InData(iCount + 0) Mod &H100, Byte))
+                    RecordTemp = AlarmLogName(Alarmnum, InData(iCount + 0) Mod &H100)
                     ' Word 4 holds the alarm number with its bytes swapped, so &H0201 → 1*256+2 =
                     ' 258.
                     EventRecord(i).AlarmNum = CStr((InData(iCount + 4) Mod &H100) * &H100 + (InData(iCount + 4) >> 8))
                 Case 2
                     EventRecord(i).EventType = Info(ParaSet.info_Text.起停机事件)
-                    RecordTemp = EventLogName(Alarmnum, CType(InData(iCount + 0) Mod &H100, Byte))
+                    RecordTemp = EventLogName(Alarmnum, InData(iCount + 0) Mod &H100)
                     EventRecord(i).AlarmNum = ""
                 Case Else
                     EventRecord(i).EventType = " "
-                    RecordTemp = AlarmLogName(Alarmnum, CType(InData(iCount + 0) Mod &H100, Byte))
+                    RecordTemp = AlarmLogName(Alarmnum, InData(iCount + 0) Mod &H100)
                     EventRecord(i).AlarmNum = CStr((InData(iCount + 4) Mod &H100) * &H100 + (InData(iCount + 4) >> 8))
             End Select
             EventRecord(i).EventItem = RecordTemp
@@ -934,7 +932,7 @@ Module TALDAVEX6000MainF
                 Array.Reverse(EventRecord)
             Else
                 Array.Reverse(EventRecord, 0, StartNum)
-                Array.Reverse(EventRecord, StartNum, CType(num - StartNum, UShort))
+                Array.Reverse(EventRecord, StartNum, num - StartNum)
             End If
         End If
 
