@@ -77,7 +77,7 @@ L0:
     ''' <summary>
     ''' Only a failure of the first block (&amp;H1000) returns False; later blocks that fail are
     ''' skipped. The 48-register &amp;H1100 block and the &amp;H2500 block are read only for
-    ''' EVSADEX with RealTimeData(26) at least 25. ContorlSoftVer 0 selects the shorter &amp;H1700
+    ''' EVSADEX with RealTimeData(26) at least 25. ControlSoftVer 0 selects the shorter &amp;H1700
     ''' and &amp;H8000 blocks and skips &amp;H9000. Progress is shown only while ComCmd.WConfig is
     ''' clear.
     ''' </summary>
@@ -96,7 +96,7 @@ L0:
 
         If ReadWriteData(ModAddr, 3, &H1300, 210) AndAlso Not ComCmd.WConfig Then FrmMain.ToolStripProgressBar1.Value = 28
 
-        If ContorlSoftVer = 0 Then
+        If ControlSoftVer = 0 Then
             If ReadWriteData(ModAddr, 3, &H1700, 36) AndAlso Not ComCmd.WConfig Then FrmMain.ToolStripProgressBar1.Value = 36
         Else
             If ReadWriteData(ModAddr, 3, &H1700, 60) AndAlso Not ComCmd.WConfig Then FrmMain.ToolStripProgressBar1.Value = 36
@@ -112,7 +112,7 @@ L0:
             If ReadWriteData(ModAddr, 3, &H2500, 140) AndAlso Not ComCmd.WConfig Then FrmMain.ToolStripProgressBar1.Value = 88
         End If
 
-        If ContorlSoftVer = 0 Then
+        If ControlSoftVer = 0 Then
             If ReadWriteData(ModAddr, 3, &H8000, 170) AndAlso Not ComCmd.WConfig Then FrmMain.ToolStripProgressBar1.Value = 100
         Else
             If ReadWriteData(ModAddr, 3, &H8000, 210) AndAlso Not ComCmd.WConfig Then FrmMain.ToolStripProgressBar1.Value = 100
@@ -898,13 +898,13 @@ erro:
     ''' Drops non-ASCII characters missing from StrWord and lists them in one message when
     ''' Display_Bool is True. Set_Str_Name would otherwise store them as spaces.
     ''' </summary>
-    Public Function Str_sd(ByVal Name_Costom As String, Optional ByVal Display_Bool As Boolean = True) As String
+    Public Function Str_sd(ByVal Name_Custom As String, Optional ByVal Display_Bool As Boolean = True) As String
         Dim config_i As Integer
         Dim Lang_str As String = ""
         Dim str_1 As String = ""
         Dim str_2 As String = ""
-        For config_i = 1 To Len(Name_Costom)
-            Lang_str = Mid(Name_Costom, config_i, 1)
+        For config_i = 1 To Len(Name_Custom)
+            Lang_str = Mid(Name_Custom, config_i, 1)
             If Lang_str = "" Then Continue For
             If (AscW(Lang_str) < 0) Or (AscW(Lang_str) >= 128) Then
                 If InStr(StrWord, Lang_str, CompareMethod.Text) = 0 Then

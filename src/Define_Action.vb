@@ -5,7 +5,7 @@ Partial Module Define
     Public USB_Com As Boolean
     Public YzCode As Byte
     Public KeyName As String
-    Public ContorlType As UShort    '集控类型
+    Public ControlType As UShort    '集控类型
     Public ActionType() As String
     ''' <summary>
     ''' Backed by Byte; 总数 = 3 follows the three actions numbered 0 to 2.

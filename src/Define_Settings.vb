@@ -16,13 +16,13 @@ Partial Module Define
 
     Public Ala As Integer = 0
 
-    Public RemoteContorlFlag As Byte = 1, CancelFlag As Byte = 1
-    Public ContorlTypeStr As String = "EVSADEX"
+    Public RemoteControlFlag As Byte = 1, CancelFlag As Byte = 1
+    Public ControlTypeStr As String = "EVSADEX"
     ''' <summary>
     ''' Read once from the application's product version when the module initializes.
     ''' </summary>
-    Public ContorlSoftVerStr As String = Application.ProductVersion
-    Public ContorlSoftVer As UShort = 1
+    Public ControlSoftVerStr As String = Application.ProductVersion
+    Public ControlSoftVer As UShort = 1
     Public SpeedFlag As Boolean = True
     Public TypeFlag As Boolean = False
 
@@ -34,7 +34,7 @@ Partial Module Define
 
     Public WriteZiKuFlag As Boolean = True
     Public Display_Str As Boolean = False
-    Public Display_Output_Costom As Boolean = False
+    Public Display_Output_Custom As Boolean = False
 
     ''' <summary>
     ''' Each of these arrays holds 21 entries, indices 0 to 20.

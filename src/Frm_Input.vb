@@ -61,7 +61,7 @@ Partial Friend Class Frm_Input
 
                 '判断通道范围
                 If jj Mod 5 = 3 Then
-                    Thing.Items.AddRange(InputRanage_C)
+                    Thing.Items.AddRange(InputRange_C)
                 End If
 
                 If jj Mod 5 = 4 Then
@@ -84,7 +84,7 @@ Partial Friend Class Frm_Input
 
                 '判断通道范围
                 If jj Mod 5 = 3 Then
-                    Thing.Items.AddRange(InputRanage_E)
+                    Thing.Items.AddRange(InputRange_E)
                 End If
 
                 If jj Mod 5 = 4 Then
@@ -151,7 +151,7 @@ Partial Friend Class Frm_Input
         ComboBox56, ComboBox56, ComboBox56, ComboBox56, ComboBox57, ComboBox57, ComboBox57, ComboBox57, ComboBox57, ComboBox58, ComboBox58, ComboBox58, ComboBox58, ComboBox58, ComboBox59, _
         ComboBox59, ComboBox59, ComboBox59, ComboBox59, ComboBox60, ComboBox60, ComboBox60, ComboBox60, ComboBox60}
         Try
-            If ContorlSoftVer = 0 Then
+            If ControlSoftVer = 0 Then
                 Label28.Visible = False
                 Label29.Visible = False
                 Label33.Visible = False

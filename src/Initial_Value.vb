@@ -1608,10 +1608,10 @@ Module Initial_Value
         Next
 
         ' The fill loop has to run before the Set_Str_Name calls, or it would overwrite their
-        ' text. With ContorlSoftVer = 0 only the CN starts are written, with text in the display
+        ' text. With ControlSoftVer = 0 only the CN starts are written, with text in the display
         ' language. Starts 914 to 954 (labels 12 to 16) and the whole EN area keep the fill or the
         ' default.
-        If ContorlSoftVer = 0 Then
+        If ControlSoftVer = 0 Then
             If InitValue(1) = 0 Then
                 Set_Str_Name(794, "可编程输入口1", 0)
                 Set_Str_Name(804, "可编程输入口2", 0)
@@ -1649,7 +1649,7 @@ Module Initial_Value
                 Set_Str_Name(904, "Sensor 3", 0)
             End If
         Else
-            ' Any other ContorlSoftVer writes both the CN labels (794 to 994) and the EN labels
+            ' Any other ControlSoftVer writes both the CN labels (794 to 994) and the EN labels
             ' (1004 to 1204), whatever InitValue(1) holds. Each EN start is its CN start plus 210,
             ' e.g. 854 and 1064.
             Set_Str_Name(794, "可编程输入口1", 0)

@@ -14,7 +14,7 @@ Partial Module Define
     ''' <summary>
     ''' All five are Byte, so each ranges 0 to 255.
     ''' </summary>
-    Public Output_Frm_Num, Input_Frm_Num, Realay_define_Num, Sensor_Frm_Num, Bat_Frm_Num As Byte
+    Public Output_Frm_Num, Input_Frm_Num, Relay_define_Num, Sensor_Frm_Num, Bat_Frm_Num As Byte
     Public Sensor_Addr, Sensor_Addr1 As UInt32
 
     Public WStrWordUcodeFlag As Boolean

@@ -59,8 +59,8 @@ Module ParaSet
     Public InputAv_C() As String = {"常开", "常闭"}
     Public InputAv_E() As String = {"Normally Open", "Normally Closed"}
 
-    Public InputRanage_C() As String = {"总是有效", "安全运行后有效", "从不有效"}
-    Public InputRanage_E() As String = {"Always", "After Safety On", "Never"}
+    Public InputRange_C() As String = {"总是有效", "安全运行后有效", "从不有效"}
+    Public InputRange_E() As String = {"Always", "After Safety On", "Never"}
 
     Public Action_C() As String = {"报警停机", "警告", "指示"}
     Public Action_E() As String = {"Shutdown", "Warning", "Indication"}

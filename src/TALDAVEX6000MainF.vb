@@ -61,8 +61,8 @@ Module TALDAVEX6000MainF
     Public Sub String_To_IndataConfig()
 
         Dim i As UInt16
-        ' ContorlSoftVer 0 has one text area and only blocks 0-11 are filled.
-        If ContorlSoftVer = 0 Then
+        ' ControlSoftVer 0 has one text area and only blocks 0-11 are filled.
+        If ControlSoftVer = 0 Then
 
             '故障设置字符
             For i = 0 To 11
@@ -98,7 +98,7 @@ Module TALDAVEX6000MainF
 
     ''' <summary>
     ''' Reads the fault text blocks out of config slots. Config_flag 1 fills the display copies, 2
-    ''' fills the copies used for writing, and any other value fills both. ContorlSoftVer 0 reads 17
+    ''' fills the copies used for writing, and any other value fills both. ControlSoftVer 0 reads 17
     ''' blocks from one area; otherwise 21 blocks are read from both areas and InitValue(1) picks
     ''' which one is current.
     ''' </summary>
@@ -106,7 +106,7 @@ Module TALDAVEX6000MainF
 
         Dim i As UInt16
 
-        If ContorlSoftVer = 0 Then
+        If ControlSoftVer = 0 Then
 
             '故障设置字符
             If Config_flag = 1 Then '用作配置显示
@@ -210,11 +210,11 @@ Module TALDAVEX6000MainF
     Public Function WriteConfig() As Boolean
         Dim i As Int32
         Dim add, No_2bit As UInt16
-        Dim ErrFlag, ReadSuccess As Boolean
+        Dim ErrFlag, WriteSuccess As Boolean
 
         WriteConfig = False
         ErrFlag = False
-        ReadSuccess = False
+        WriteSuccess = False
         If Com_Hold Then Exit Function
         Call Config_string_addr_init()
 
@@ -245,8 +245,8 @@ Module TALDAVEX6000MainF
                 ElseIf i < TALDAVEX6000_PY3 Then '测控参数改变，非长度
                     add = 4864 + i - TALDAVEX6000_PY2
                 ElseIf i < TALDAVEX6000_PY4 Then
-                    ' With ContorlSoftVer 0 only slots 272-307 of this range are sent.
-                    If ContorlSoftVer = 0 Then
+                    ' With ControlSoftVer 0 only slots 272-307 of this range are sent.
+                    If ControlSoftVer = 0 Then
                         If i < 308 Then
                             add = 5888 + i - TALDAVEX6000_PY3
                         Else
@@ -291,8 +291,8 @@ Module TALDAVEX6000MainF
 
                     add = 32768 + i - TALDAVEX6000_PYStrStart
                 ElseIf i < TALDAVEX6000_PYMAX Then
-                    ' The second text area is written only when ContorlSoftVer is not 0.
-                    If ContorlSoftVer = 0 Then
+                    ' The second text area is written only when ControlSoftVer is not 0.
+                    If ControlSoftVer = 0 Then
                         ErrFlag = True 'Err
                         i = TALDAVEX6000_PYMAX - 1
                     Else
@@ -338,7 +338,7 @@ Module TALDAVEX6000MainF
                 End If
 
             ElseIf CancelFlag = 0 Then
-                ReadSuccess = False
+                WriteSuccess = False
                 With FrmMain
                     .ToolStripProgressBar1.Visible = False
                     .Button1.Visible = False
@@ -358,9 +358,9 @@ Module TALDAVEX6000MainF
         ' The bar reaches 100 only when the loop got as far as slot 1213. Leaving through Exit
         ' While after a declined retry leaves it lower, so the result is False.
         If FrmMain.ToolStripProgressBar1.Value = 100 Then '成功写入
-            ReadSuccess = True
+            WriteSuccess = True
         End If
-        Return ReadSuccess
+        Return WriteSuccess
 
     End Function
 
@@ -406,7 +406,7 @@ Module TALDAVEX6000MainF
                 Else
                     RealTimeData(26) = InData(0)
 
-                    ContorlSoftVer = 1
+                    ControlSoftVer = 1
 
                     '串口通信异常
                     If ReadWriteData(ModAddr, 3, 4096, 1, 0) = False Then
@@ -414,7 +414,7 @@ Module TALDAVEX6000MainF
                         Exit Sub
                     End If
 
-                    ContorlType = TALDAVEX6000TYPE
+                    ControlType = TALDAVEX6000TYPE
                     If ReadModConfig() = False Then
                         WorkNum = 0
                     Else
@@ -428,7 +428,7 @@ Module TALDAVEX6000MainF
                 End If
 
             Case 3
-                If ContorlType = TALDAVEX6000TYPE Then
+                If ControlType = TALDAVEX6000TYPE Then
                     If ReadWriteData(ModAddr, 3, 0, 21, 0) = False Then
                         WorkNum = 0
                         Exit Sub
@@ -441,18 +441,18 @@ Module TALDAVEX6000MainF
                     ' RealTimeData(25) comes from register 41 (16+25) and keeps its old value, 0
                     ' at start, until a node reading that block is selected.
                     If RealTimeData(25) = TALDAVEX6000TYPEA Then
-                        ContorlTypeStr = "EVSADEX-old"
+                        ControlTypeStr = "EVSADEX-old"
                     ElseIf RealTimeData(25) = TALDAVEX6000EG Then
-                        ContorlTypeStr = "TALDAVEX6000EG"
+                        ControlTypeStr = "TALDAVEX6000EG"
                     ElseIf RealTimeData(25) = TALDAVEX6000ED Then
-                        ContorlTypeStr = "TALDAVEX6000ED"
+                        ControlTypeStr = "TALDAVEX6000ED"
                     ElseIf RealTimeData(25) = TALDAVEX6000E Then
-                        ContorlTypeStr = "TALDAVEX6000E"
+                        ControlTypeStr = "TALDAVEX6000E"
                     ElseIf RealTimeData(25) = TALDAVEX6000S Then
-                        ContorlTypeStr = "EVSADEX"
+                        ControlTypeStr = "EVSADEX"
 
                     Else
-                        ContorlTypeStr = CStr(IIf(InitValue(1) = 0, "型号检测中", "Type is checking "))
+                        ControlTypeStr = CStr(IIf(InitValue(1) = 0, "型号检测中", "Type is checking "))
                     End If
                     TypeFlag = True
                 End If
@@ -467,7 +467,7 @@ Module TALDAVEX6000MainF
 
                 Select Case Tag_treeview
                     Case 1114112, 1118208, 1122304
-                        If ContorlType = TALDAVEX6000TYPE Then
+                        If ControlType = TALDAVEX6000TYPE Then
                             If ReadWriteData(ModAddr, 3, 16, 69, 0) = False Then
                                 WorkNum = 0
                             Else
@@ -477,7 +477,7 @@ Module TALDAVEX6000MainF
                             End If
                         End If
                     Case 1126400
-                        If ContorlType = TALDAVEX6000TYPE Then
+                        If ControlType = TALDAVEX6000TYPE Then
                             If ReadWriteData(ModAddr, 3, 16, 69, 0) = False Then
                                 WorkNum = 0
                             Else
@@ -503,7 +503,7 @@ Module TALDAVEX6000MainF
                             Next
                         End If
                     Case 1183744 '读取实时数据查询
-                        If ContorlType = TALDAVEX6000TYPE Then
+                        If ControlType = TALDAVEX6000TYPE Then
                             If ReadWriteData(ModAddr, 3, 16, 69, 0) = False Then
                                 WorkNum = 0
                             Else
@@ -521,7 +521,7 @@ Module TALDAVEX6000MainF
                         End If
 
                     Case 1179648
-                        If ContorlType = TALDAVEX6000TYPE Then
+                        If ControlType = TALDAVEX6000TYPE Then
                             If ReadWriteData(ModAddr, 3, 16, 69, 0) = False Then
                                 WorkNum = 0
                             Else
@@ -543,7 +543,7 @@ Module TALDAVEX6000MainF
                     WorkNum = 2
                     Exit Sub
                 End If
-                If RemoteContorlFlag = 0 Then
+                If RemoteControlFlag = 0 Then
                     ' Function 5 writes one coil. The first remote command after start sends 0 and
                     ' every later one sends &HFF00.
                     If ReadWriteData(ModAddr, 5, ComCmd.RemoteControl - 1, False, 0) = False Then
@@ -556,7 +556,7 @@ Module TALDAVEX6000MainF
                         Exit Sub
                     End If
                 End If
-                RemoteContorlFlag = 1
+                RemoteControlFlag = 1
                 ComCmd.RemoteControl = 0
                 If WorkNum = 4 And ComCmd.RConfig = False Then
                     WorkNum = 2
@@ -566,8 +566,8 @@ Module TALDAVEX6000MainF
                     WorkNum = 2
                     Exit Sub
                 End If
-                Display_Output_Costom = True
-                ContorlType = TALDAVEX6000TYPE
+                Display_Output_Custom = True
+                ControlType = TALDAVEX6000TYPE
                 If ReadConfig() = True Then
 
                     With FrmMain
@@ -627,7 +627,7 @@ Module TALDAVEX6000MainF
                     MsgBox(Info(info_Text.读取数据失败), MsgBoxStyle.OkOnly + MsgBoxStyle.Information, Info(info_Text.提示))
                 End If
                 ComCmd.RConfig = False
-                Display_Output_Costom = False
+                Display_Output_Custom = False
                 If WorkNum = 5 And ComCmd.WConfig = False Then
                     WorkNum = 2
                 End If

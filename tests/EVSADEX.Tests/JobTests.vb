@@ -38,7 +38,7 @@ Public Class JobTests
                  SetModule("41=6160", "42=30", "4353=1800")
                  Identified()
                  Assert.Equal(30, RealTimeData(26))
-                 Assert.Equal(6000, ContorlType)
+                 Assert.Equal(6000, ControlType)
                  Assert.Equal(1800, ModConfig(15))
              End Sub)
     End Sub
@@ -49,7 +49,7 @@ Public Class JobTests
                  SetModule("0=4660", "41=6100", "42=30")
                  Identified()
                  Main.TreeView1.SelectedNode = Main.TreeView1.Nodes(0)
-                 Assert.True(Pump(Function() ContorlTypeStr = "EVSADEX-old"))
+                 Assert.True(Pump(Function() ControlTypeStr = "EVSADEX-old"))
                  Assert.Equal(4660, BitData(0))
                  Assert.Equal(6100, RealTimeData(25))
                  SetModule("30720=5", "30802=7", "41=6100", "42=30")

@@ -98,7 +98,7 @@ Public Class RuleTests
                  OpenCom()
                  RealTimeData(26) = 20
                  InitValue(0) = "EVSADEX"
-                 ContorlSoftVer = 1
+                 ControlSoftVer = 1
                  ReDim ModConfig(1213)
                  ReDim IndataConfig(1213)
                  For Each slot As Integer In {100, 58, 620, 700, 920, 1000, 1050}
@@ -206,12 +206,12 @@ Public Class RuleTests
                      Assert.Equal("Set Value", CType(Main.fr, Frm_Engine_Speed).MyControl1.CName)
                      Main.TreeView1.SelectedNode = Main.TreeView1.Nodes(1).Nodes(1)
                      Assert.Equal("18 High Speed Oil Pump", CType(Main.fr, Frm_Input).ComboBox2.Items(18))
-                     ContorlSoftVer = 0
+                     ControlSoftVer = 0
                      InitConfig_Init()
                      Assert.Equal({"Over Ride Mode", "Fuel Leakage Input"}, {Get_Str_Name(984), Get_Str_Name(994)})
                  Finally
                      InitValue(1) = "0"
-                     ContorlSoftVer = 1
+                     ControlSoftVer = 1
                      InitConfig_Init()
                      AlarmName()
                  End Try
