@@ -1,9 +1,5 @@
 Partial Module Define
 
-    ''' <summary>
-    ''' These arrays are declared unsized, so they are Nothing until ReDim and indexing them before
-    ''' that throws.
-    ''' </summary>
     Public InitConfig() As UShort
     Public IndataConfig() As UShort
 
@@ -14,9 +10,6 @@ Partial Module Define
 
     Public ReadWriteFlag As Byte
     Public Const Mode_Version As UShort = 10   '程序版本号
-    ''' <summary>
-    ''' In VB both names take the Byte type from the single As clause.
-    ''' </summary>
     Public CRCL, CRCH As Byte    '' CRC低位、CRC高位
     Public InData() As UShort  '仪表输入数据
     Public ModAddr As Byte
@@ -34,9 +27,6 @@ Partial Module Define
     ''' Qzk 512 of 12.
     ''' </summary>
     Public Hzk(1023, 23) As Byte, Ezk(245, 11) As Byte, Tzk(511, 23) As Byte, Qzk(511, 11) As Byte   '定义字库数组
-    ''' <summary>
-    ''' LCD_Buffer holds 88 bytes, indices 0 to 87.
-    ''' </summary>
     Public LCD_Buffer(87) As Byte, LcdBackColor As New SolidBrush(Color.GreenYellow), LcdFontColor As New SolidBrush(Color.Black), _
     Tag_treeview As Integer, ZK_Num_HZ As Integer, ZK_Num_OHZ As Integer, ZK_Num_OASC As Integer, WorkNum As Byte, _
     ZK_Num_Label As Integer, DelayDisplayTime As Byte, EventLog(,) As String

@@ -7,9 +7,6 @@ Partial Module Define
     Public KeyName As String
     Public ControlType As UShort    '集控类型
     Public ActionType() As String
-    ''' <summary>
-    ''' Backed by Byte; 总数 = 3 follows the three actions numbered 0 to 2.
-    ''' </summary>
     Public Enum Action As Byte
         报警停机 = 0
         警告 = 1

@@ -1,9 +1,5 @@
 Partial Module Define
 
-    ''' <summary>
-    ''' Cmd is a value type, so set fields on ComCmd itself; changing a copy leaves ComCmd
-    ''' unchanged.
-    ''' </summary>
     Public ComCmd As Cmd
     Public Structure Cmd
         Public RConfig As Boolean

@@ -1,8 +1,5 @@
 Partial Module Define
 
-    ''' <summary>
-    ''' All fields are kept as text.
-    ''' </summary>
     Public Structure _EventRecord
         Dim EventType As String
         Dim EventItem As String
@@ -11,8 +8,5 @@ Partial Module Define
         Dim AlarmNum As String
     End Structure
     Public Const EventCount As UShort = 99
-    ''' <summary>
-    ''' Stays Nothing until it is dimensioned.
-    ''' </summary>
     Public EventRecord() As _EventRecord
 End Module

@@ -1,7 +1,4 @@
 Partial Module Define
-    ''' <summary>
-    ''' As Byte, these start indices cannot exceed 255.
-    ''' </summary>
     Public SensorIndex As Byte  '从遥测数据的第几个开始是传感器
     Public InputIndex As Byte  '从遥测数据的第几个开始是开入
     Public ReturnFlag As Boolean

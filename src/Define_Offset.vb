@@ -3,10 +3,6 @@ Option Explicit On
 
 Partial Module Define
 
-    ''' <summary>
-    ''' Offsets rise in order, and the later values below are built from TALDAVEX6000_PY9, so changing it
-    ''' shifts them all.
-    ''' </summary>
     Public Const TALDAVEX6000_PY1 As Integer = 14
     Public Const TALDAVEX6000_PY2 As Integer = 62
     Public Const TALDAVEX6000_PY3 As Integer = 272
@@ -16,18 +12,9 @@ Partial Module Define
     Public Const TALDAVEX6000_PY7 As Integer = 512
     Public Const TALDAVEX6000_PY8 As Integer = 608
     Public Const TALDAVEX6000_PY9 As Integer = 654
-    ''' <summary>
-    ''' 654 + 140 = 794.
-    ''' </summary>
     Public Const TALDAVEX6000_PYStrStart As Integer = TALDAVEX6000_PY9 + 140
-    ''' <summary>
-    ''' 794 + 210 = 1004.
-    ''' </summary>
     Public Const TALDAVEX6000_PYStrStart_US As Integer = TALDAVEX6000_PY9 + 140 + 210
 
-    ''' <summary>
-    ''' 1004 + 210 = 1214, the largest offset here.
-    ''' </summary>
     Public Const TALDAVEX6000_PYMAX As Integer = TALDAVEX6000_PY9 + 140 + 210 + 210
 
     Public Const JZ_PY1 As Integer = 36

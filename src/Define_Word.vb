@@ -18,9 +18,6 @@ Partial Module Define
 
     '新外形代码
     Public Const TALDAVEX6000TYPEA As UShort = 6100
-    ''' <summary>
-    ''' Same text as TALDAVEX6000TYPE_Str under a different code.
-    ''' </summary>
     Public Const TALDAVEX6000TYPEA_Str As String = "EVSADEX-old"
 
 

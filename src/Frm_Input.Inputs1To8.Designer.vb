@@ -1,5 +1,4 @@
 Partial Class Frm_Input
-    Inherits System.Windows.Forms.Form
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Public WithEvents _Frame2_16 As System.Windows.Forms.GroupBox
     Friend WithEvents Label17 As System.Windows.Forms.Label

@@ -1,5 +1,4 @@
 Partial Class Frm_Input
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
     Friend WithEvents ComboBox31 As System.Windows.Forms.ComboBox

@@ -1,8 +1,5 @@
 Partial Module Define
     Public LanguageNameStr, LanguagePath As String
-    ''' <summary>
-    ''' Members are numbered explicitly from 0 to 2.
-    ''' </summary>
     Public Enum Language
         简体中文 = 0
         英文 = 1
@@ -11,9 +8,6 @@ Partial Module Define
     Public WriteChinese, WriteOther As Boolean
 
 
-    ''' <summary>
-    ''' All five are Byte, so each ranges 0 to 255.
-    ''' </summary>
     Public Output_Frm_Num, Input_Frm_Num, Relay_define_Num, Sensor_Frm_Num, Bat_Frm_Num As Byte
     Public Sensor_Addr, Sensor_Addr1 As UInt32
 
