@@ -755,7 +755,6 @@ erro:
         Dim ln As UInt16 = 0
         Dim chars As UInt16 = 0
         Dim str_space As String = ""
-        config_i = 0
         Do
             Select Case Config_flag
                 Case 0

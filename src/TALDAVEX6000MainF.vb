@@ -199,7 +199,6 @@ Module TALDAVEX6000MainF
     ''' </summary>
     Private Sub Config_string_addr_init()
         Dim i As UInt16
-        i = 0
         For i = 0 To 20
             Config_string_addr(i) = 1
         Next
