@@ -250,8 +250,8 @@ Partial Friend Class Frm_Input
 
                 '保护模式判断
                 CheckBox3.Checked = CBool(IndataConfig(Add_Start + 6 * 2 + 5))
-                ' Offset 6 * 2 + 5 = 17 is word 5 of channel 2. The next lines
-                ' give 23, 29 and 35, which are channels 3, 4 and 5.
+                ' Offset 6 * 2 + 5 = 17 is word 5 of channel 2. The next lines give 23, 29 and 35,
+                ' which are channels 3, 4 and 5.
                 CheckBox4.Checked = CBool(IndataConfig(Add_Start + 6 * 3 + 5))
 
                 'FM-407 Please add contorl state save
